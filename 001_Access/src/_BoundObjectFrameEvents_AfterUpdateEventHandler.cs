@@ -1,0 +1,10 @@
+/*
+ * Declares the parameterless handler type for the frame's after-update event.
+ */
+namespace Access
+{
+    using System.Runtime.InteropServices;
+
+    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    public delegate void _BoundObjectFrameEvents_AfterUpdateEventHandler();
+}

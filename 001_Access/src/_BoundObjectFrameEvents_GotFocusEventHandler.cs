@@ -1,0 +1,10 @@
+/*
+ * Declares the parameterless handler type for the frame gaining focus.
+ */
+namespace Access
+{
+    using System.Runtime.InteropServices;
+
+    [TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
+    public delegate void _BoundObjectFrameEvents_GotFocusEventHandler();
+}

@@ -1,0 +1,10 @@
+/*
+ * Declares the parameterless handler type for the frame losing focus.
+ */
+namespace Access
+{
+    using System.Runtime.InteropServices;
+
+    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    public delegate void _BoundObjectFrameEvents_LostFocusEventHandler();
+}

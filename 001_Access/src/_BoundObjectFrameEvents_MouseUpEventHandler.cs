@@ -1,0 +1,11 @@
+/*
+ * Declares the frame mouse-up handler type, with Button and Shift as 16-bit integers and X and Y
+ * as 4-byte floats, all passed by reference.
+ */
+namespace Access
+{
+    using System.Runtime.InteropServices;
+
+    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    public delegate void _BoundObjectFrameEvents_MouseUpEventHandler([In, Out, MarshalAs(UnmanagedType.I2)] ref short Button, [In, Out, MarshalAs(UnmanagedType.I2)] ref short Shift, [In, Out, MarshalAs(UnmanagedType.R4)] ref float X, [In, Out, MarshalAs(UnmanagedType.R4)] ref float Y);
+}

@@ -1,0 +1,10 @@
+/*
+ * Declares the parameterless handler type for a click on a check box.
+ */
+namespace Access
+{
+    using System.Runtime.InteropServices;
+
+    [TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
+    public delegate void _CheckBoxEvents_ClickEventHandler();
+}

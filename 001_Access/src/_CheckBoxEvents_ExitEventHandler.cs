@@ -1,0 +1,10 @@
+/*
+ * Declares the check box exit handler type; handlers must assign the out Cancel.
+ */
+namespace Access
+{
+    using System.Runtime.InteropServices;
+
+    [TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
+    public delegate void _CheckBoxEvents_ExitEventHandler(out short Cancel);
+}

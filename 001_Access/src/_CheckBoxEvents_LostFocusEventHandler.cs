@@ -1,0 +1,10 @@
+/*
+ * Declares the parameterless handler type for a check box losing focus.
+ */
+namespace Access
+{
+    using System.Runtime.InteropServices;
+
+    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    public delegate void _CheckBoxEvents_LostFocusEventHandler();
+}
