@@ -6,6 +6,6 @@ namespace Access
 {
     using System.Runtime.InteropServices;
 
-    [TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
+    [ComVisible(false)]
     public delegate void _BoundObjectFrameEvents_BeforeUpdateEventHandler(out short Cancel);
 }

@@ -5,6 +5,6 @@ namespace Access
 {
     using System.Runtime.InteropServices;
 
-    [TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
+    [ComVisible(false)]
     public delegate void _BoundObjectFrameEvents_GotFocusEventHandler();
 }

@@ -6,6 +6,6 @@ namespace Access
 {
     using System.Runtime.InteropServices;
 
-    [TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
+    [ComVisible(false)]
     public delegate void _BoundObjectFrameEvents_KeyDownEventHandler([In, Out, MarshalAs(UnmanagedType.I2)] ref short KeyCode, [In, Out, MarshalAs(UnmanagedType.I2)] ref short Shift);
 }

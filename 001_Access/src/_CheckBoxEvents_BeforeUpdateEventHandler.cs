@@ -5,6 +5,6 @@ namespace Access
 {
     using System.Runtime.InteropServices;
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void _CheckBoxEvents_BeforeUpdateEventHandler(out short Cancel);
 }

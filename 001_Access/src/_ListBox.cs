@@ -291,56 +291,48 @@ namespace Access
     /// nothing to cancel.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void _ListBoxEvents_BeforeUpdateEventHandler(out short Cancel);
 
     /// <summary>
     /// Takes no parameters and matches AfterUpdate in _ListBoxEvents.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void _ListBoxEvents_AfterUpdateEventHandler();
 
     /// <summary>
     /// Takes no parameters and matches Enter in _ListBoxEvents.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void _ListBoxEvents_EnterEventHandler();
 
     /// <summary>
     /// Same out Cancel rule as the BeforeUpdate handler: each return path must assign it.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void _ListBoxEvents_ExitEventHandler(out short Cancel);
 
     /// <summary>
     /// Takes no parameters; matches GotFocus.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void _ListBoxEvents_GotFocusEventHandler();
 
     /// <summary>
     /// Takes no parameters; matches LostFocus.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void _ListBoxEvents_LostFocusEventHandler();
 
     /// <summary>
     /// Takes no parameters, unlike the double-click handler, which has an out Cancel.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void _ListBoxEvents_ClickEventHandler();
 
     /// <summary>
     /// Carries an out Cancel that the handler must assign, unlike the plain click handler.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void _ListBoxEvents_DblClickEventHandler(out short Cancel);
 
     /// <summary>
@@ -348,21 +340,18 @@ namespace Access
     /// variables. The mouse down, move and up handlers share this exact signature.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void _ListBoxEvents_MouseDownEventHandler(ref short Button, ref short Shift, ref float X, ref float Y);
 
     /// <summary>
     /// Same ref signature as the mouse down handler.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void _ListBoxEvents_MouseMoveEventHandler(ref short Button, ref short Shift, ref float X, ref float Y);
 
     /// <summary>
     /// Same ref signature as the mouse down handler.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void _ListBoxEvents_MouseUpEventHandler(ref short Button, ref short Shift, ref float X, ref float Y);
 
     /// <summary>
@@ -370,21 +359,18 @@ namespace Access
     /// The key up handler shares this signature.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void _ListBoxEvents_KeyDownEventHandler(ref short KeyCode, ref short Shift);
 
     /// <summary>
     /// A single short passed by reference; a value the handler writes replaces the caller's.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void _ListBoxEvents_KeyPressEventHandler(ref short KeyAscii);
 
     /// <summary>
     /// Same ref signature as the key down handler.
     /// </summary>
     [System.Runtime.InteropServices.ComVisibleAttribute(false)]
-    [System.Runtime.InteropServices.TypeLibTypeAttribute(((short)(16)))]
     public delegate void _ListBoxEvents_KeyUpEventHandler(ref short KeyCode, ref short Shift);
 
     /// <summary>

@@ -26,11 +26,9 @@ namespace Access
     }
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void _PageHdrFtrInReportEvents_FormatEventHandler(out short Cancel, [In, Out] ref short FormatCount);
  
     
     [ComVisible(false)]
-    [TypeLibType(TypeLibTypeFlags.FHidden)]
     public delegate void _PageHdrFtrInReportEvents_PrintEventHandler(out short Cancel, [In, Out] ref short PrintCount);
 }
