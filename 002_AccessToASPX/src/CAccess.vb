@@ -52,7 +52,7 @@ Public Class CAccess
             bOk = False
         Finally
             If oAccess IsNot Nothing Then
-                Runtime.InteropServices.Marshal.ReleaseComObject(oAccess)
+                If Runtime.InteropServices.Marshal.IsComObject(oAccess) Then Runtime.InteropServices.Marshal.ReleaseComObject(oAccess)
                 oAccess = Nothing
                 Cursor.Current = Cursors.Default
             End If
@@ -88,7 +88,7 @@ Public Class CAccess
         Finally
             If oAccess IsNot Nothing Then
                 oAccess.Quit(Access.AcQuitOption.acQuitSaveAll)
-                Runtime.InteropServices.Marshal.ReleaseComObject(oAccess)
+                If Runtime.InteropServices.Marshal.IsComObject(oAccess) Then Runtime.InteropServices.Marshal.ReleaseComObject(oAccess)
                 oAccess = Nothing
                 Cursor.Current = Cursors.Default
             End If
@@ -135,7 +135,7 @@ Public Class CAccess
         Finally
             If moAccess IsNot Nothing Then
                 moAccess.Quit(Access.AcQuitOption.acQuitSaveAll)
-                Runtime.InteropServices.Marshal.ReleaseComObject(moAccess)
+                If Runtime.InteropServices.Marshal.IsComObject(moAccess) Then Runtime.InteropServices.Marshal.ReleaseComObject(moAccess)
                 moAccess = Nothing
                 Cursor.Current = Cursors.Default
             End If

@@ -36,7 +36,8 @@ namespace Access
             catch (XmlException) { }
             if (root == null || root.Name != "database")
                 throw new COMException($"Unrecognized database format '{filepath}'.");
-            if (((string)root.Attribute("password") ?? "") != (bstrPassword ?? ""))
+            string sPassword = (string)root.Attribute("password");
+            if (!string.IsNullOrEmpty(sPassword) && sPassword != bstrPassword)
                 throw new COMException("Not a valid password.");
             moDatabase = root;
         }
