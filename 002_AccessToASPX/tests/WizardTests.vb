@@ -183,7 +183,7 @@ Public Class WizardTests
     Public Sub About_ShowsTheVersionAndLinksTheEulaBesideTheProgram()
         Dim oAbout As New fmAbout
         oAbout.Show()
-        Assert.Equal("Version " & Application.ProductVersion, Part(Of Label)(oAbout, "lblVersion").Text)
+        Assert.Equal("Version " & GetType(fmAbout).Assembly.GetCustomAttribute(Of AssemblyInformationalVersionAttribute)().InformationalVersion, Part(Of Label)(oAbout, "lblVersion").Text)
         Assert.Equal(Application.StartupPath & "\EULA.HTML", Part(Of LinkLabel)(oAbout, "lnkEula").Links(0).LinkData)
         Assert.True(File.Exists(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "EULA.HTML")))
     End Sub
