@@ -54,8 +54,8 @@ Public Class CAccess
             If oAccess IsNot Nothing Then
                 If Runtime.InteropServices.Marshal.IsComObject(oAccess) Then Runtime.InteropServices.Marshal.ReleaseComObject(oAccess)
                 oAccess = Nothing
-                Cursor.Current = Cursors.Default
             End If
+            Cursor.Current = Cursors.Default
         End Try
         Return bOk
 
@@ -98,8 +98,8 @@ Public Class CAccess
     End Function
 
     ''' <summary>
-    ''' Uses its own Access instance, which replaces moAccess; on return moAccess is Nothing
-    ''' whether or not the listing succeeded.
+    ''' Uses its own Access instance, which replaces moAccess once the one there is quit; on
+    ''' return moAccess is Nothing whether or not the listing succeeded.
     ''' </summary>
     Public Function FormNames() As ArrayList
 
@@ -108,6 +108,10 @@ Public Class CAccess
 
         Try
             Cursor.Current = Cursors.WaitCursor
+            If moAccess IsNot Nothing Then
+                moAccess.Quit(Access.AcQuitOption.acQuitSaveAll)
+                If Runtime.InteropServices.Marshal.IsComObject(moAccess) Then Runtime.InteropServices.Marshal.ReleaseComObject(moAccess)
+            End If
             moAccess = New Access.ApplicationClass
             moAccess.OpenCurrentDatabase(msDatabase, False, msPassword)
             mbDBOpen = True
@@ -171,6 +175,18 @@ Public Class CAccess
             
         End Try
         
+    End Sub
+
+    ''' <summary>
+    ''' Quits the instance that the constructor started, closing its database.
+    ''' </summary>
+    Public Sub Quit()
+
+        moAccess.Quit(Access.AcQuitOption.acQuitSaveAll)
+        If Runtime.InteropServices.Marshal.IsComObject(moAccess) Then Runtime.InteropServices.Marshal.ReleaseComObject(moAccess)
+        moAccess = Nothing
+        mbDBOpen = False
+
     End Sub
 
 End Class

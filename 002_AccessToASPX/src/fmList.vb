@@ -23,7 +23,7 @@ Partial Public Class fmList
             Return msPassword
         End Get
         Set(ByVal Value As String)
-            msPassword = Value.Trim
+            msPassword = Value
         End Set
     End Property
 
@@ -56,8 +56,8 @@ Partial Public Class fmList
         lblHdr.Text = "Please select the form(s) that you would like to convert to ASP.NET files."
         lblHdrBold.Text = "Choose Forms"
 
-        ' Assigning through the properties trims both values. DatabaseName and Password must be
-        ' set before the form first shows, because Trim on Nothing throws.
+        ' Assigning through the property trims the name. DatabaseName must be set before the
+        ' form first shows, because Trim on Nothing throws.
         DatabaseName = msFilename
         Password = msPassword
 

@@ -132,12 +132,12 @@ Public Class fmProgress
 
         'Caption
         If p_oCtls.SupportCaption Then
-            sCaption = p_oCtls.Caption()
+            sCaption = System.Web.HttpUtility.HtmlEncode(p_oCtls.Caption())
         End If
 
         'Text
         If p_oCtls.SupportText Then
-            sText = " Text=""" & p_oCtls.Text() & """"
+            sText = " Text=""" & System.Web.HttpUtility.HtmlEncode(p_oCtls.Text()) & """"
         End If
 
         'Picture
@@ -218,6 +218,7 @@ Public Class fmProgress
             lblProgress.Text = "Converting " & FormsList(iForm).ToString
             ' The bar's maximum is the control count of the current form only.
             progress.Maximum = oAccess.Form.Count
+            progress.Value = 0
 
             'Increment by 1
             progress.Step = 1
@@ -261,6 +262,7 @@ Public Class fmProgress
         Next
 
         'Close down the access
+        oAccess.Quit()
         oAccess = Nothing
 
         'Show the finish

@@ -61,8 +61,10 @@ Public Class WizardTests
 
     <Fact>
     Public Sub FormList_SelectsAllOrNoneAndRefusesNextWithNoneChecked()
+        Dim iRunning As Integer = Access.ApplicationClass.Running
         Dim oStep As New fmList With {.DatabaseName = msDatabase, .Password = ""}
         oStep.Show()
+        Assert.Equal(iRunning, Access.ApplicationClass.Running)
         Dim oForms As CheckedListBox = Part(Of CheckedListBox)(oStep, "chklForms")
         Click(oStep, "btnSelectAll")
         Assert.Equal(2, oForms.CheckedItems.Count)
@@ -110,18 +112,20 @@ Public Class WizardTests
     <Fact>
     Public Sub Generate_WritesOnePagePerFormWithOneElementPerMappedControl()
         Directory.CreateDirectory(msFolder)
+        Dim iRunning As Integer = Access.ApplicationClass.Running
         Dim oStep As New fmGetReady With {.DatabaseName = msDatabase, .Password = "", .FolderName = msFolder, .FormsList = New ArrayList From {"Customers", "Order Details"}}
         oStep.Show()
         Click(oStep, "btnNext")
+        Assert.Equal(iRunning, Access.ApplicationClass.Running)
         Assert.True(Part(Of Form)(Part(Of fmProgress)(oStep, "fmProgress"), "fmFinish").Visible)
 
         Dim sPage As String = File.ReadAllText(Path.Combine(msFolder, "frmCustomers.aspx"))
         Assert.Equal({"lblCompanyName_Label", "txtCompanyName", "cmbCountry", "lstContacts", "chkActive", "btnSave_Record", "btnDetails", "pnlFrame", "imgLogo", "lblGenerated"},
                      Regex.Matches(sPage, "<asp:\w+ id=""(\w+)""").Cast(Of Match).Select(Function(m) m.Groups(1).Value))
-        Assert.Contains("<asp:Label id=""lblCompanyName_Label"" style=""Z-INDEX: 101;  Left: 30px; POSITION: absolute; TOP: 30px"" runat=""server""  Width=""120px""  Height=""20px""  BackColor=""white""  Font-Names=""Tahoma""  Font-Size=""8""  Font-Bold=""True""    ForeColor=""0""   >Company Name</asp:Label>", sPage)
+        Assert.Contains("<asp:Label id=""lblCompanyName_Label"" style=""Z-INDEX: 101;  Left: 30px; POSITION: absolute; TOP: 30px"" runat=""server""  Width=""120px""  Height=""20px""  BackColor=""white""  Font-Names=""Tahoma""  Font-Size=""8""  Font-Bold=""True""    ForeColor=""0""   >Company &amp; &lt;Name&gt;</asp:Label>", sPage)
         Assert.Contains("<asp:DropDownList id=""cmbCountry"" style=""Z-INDEX: 101;  Left: 160px; POSITION: absolute; TOP: 65px"" runat=""server""  Width=""180px""  Height=""25px""  BackColor=""16777215""  Font-Names=""Arial""  Font-Size=""10""   Font-Italic=""True""   ForeColor=""8388608""   ></asp:DropDownList>", sPage)
         Assert.Contains("<asp:CheckBox id=""chkActive"" style=""Z-INDEX: 101;  Left: 143px; POSITION: absolute; TOP: 208px""", sPage)
-        Assert.Contains("ForeColor=""255""  Text=""Save""  ></asp:Button>", sPage)
+        Assert.Contains("ForeColor=""255""  Text=""&quot;Save&quot;""  ></asp:Button>", sPage)
         Assert.Contains("ImageUrl=""C:\Pictures\logo.gif""", sPage)
         Assert.Contains("<asp:Label id=""lblGenerated"" style=""Z-INDEX: 101; LEFT: 10px; POSITION: absolute; TOP: 310px""", sPage)
 

@@ -24,6 +24,12 @@ namespace Access
     {
         private XElement moDatabase;
         private readonly Dictionary<string, FormObject> moOpenForms = new Dictionary<string, FormObject>(StringComparer.OrdinalIgnoreCase);
+        private bool mbQuit;
+
+        /// <summary>Instances started and not yet quit, as the running Access processes would be.</summary>
+        public static int Running { get; private set; }
+
+        public ApplicationClass() { Running++; }
 
         public void OpenCurrentDatabase(string filepath, bool Exclusive = false, string bstrPassword = "")
         {
@@ -48,7 +54,12 @@ namespace Access
             moDatabase = null;
         }
 
-        public void Quit(AcQuitOption Option = AcQuitOption.acQuitSaveAll) => CloseCurrentDatabase();
+        public void Quit(AcQuitOption Option = AcQuitOption.acQuitSaveAll)
+        {
+            if (!mbQuit) Running--;
+            mbQuit = true;
+            CloseCurrentDatabase();
+        }
 
         public CurrentProject CurrentProject => this;
         public DoCmd DoCmd => this;
