@@ -108,10 +108,7 @@ Public Class CAccess
 
         Try
             Cursor.Current = Cursors.WaitCursor
-            If moAccess IsNot Nothing Then
-                moAccess.Quit(Access.AcQuitOption.acQuitSaveAll)
-                If Runtime.InteropServices.Marshal.IsComObject(moAccess) Then Runtime.InteropServices.Marshal.ReleaseComObject(moAccess)
-            End If
+            If moAccess IsNot Nothing Then Quit()
             moAccess = New Access.ApplicationClass
             moAccess.OpenCurrentDatabase(msDatabase, False, msPassword)
             mbDBOpen = True
