@@ -16,7 +16,7 @@ namespace Access {
     [DefaultMember("Value")]
     [Guid("331FDD00-CF31-11CD-8701-00AA003F0F07")]
     [ComImport]
-    [TypeLibType(4304)]
+    [TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
     public interface _AccessProperty : DAO.Property {
         [DispId(10)]
         DAO.Properties Properties { [return: MarshalAs(UnmanagedType.Interface)] [MethodImpl(MethodImplOptions.InternalCall)] [DispId(10)] get; }
