@@ -151,12 +151,12 @@ Public Class CASPX
     ''' <summary>
     ''' Valid only between construction and Close; afterwards the writer is Nothing.
     ''' </summary>
-    Public Sub WriteASP(ByVal p_sGenLabel As String)
-        fAspx.WriteLine(p_sGenLabel)
+    Public Sub WriteASP(ByVal p_sLine As String)
+        fAspx.WriteLine(p_sLine)
     End Sub
 
-    Public Sub WriteVB(ByVal p_sGenLabel As String)
-        fAspxVB.WriteLine(p_sGenLabel)
+    Public Sub WriteVB(ByVal p_sLine As String)
+        fAspxVB.WriteLine(p_sLine)
     End Sub
 
 End Class

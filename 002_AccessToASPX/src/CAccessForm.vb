@@ -161,17 +161,13 @@ Public Class CAccessForm
 
     Public Function FontName() As String
 
-        Dim s As String = moCtls(miCounter).FontName.ToString()
-
-        Return s
+        Return moCtls(miCounter).FontName.ToString()
 
     End Function
 
     Public Function FontSize() As String
 
-        Dim s As String = moCtls(miCounter).FontSize.ToString()
-
-        Return s
+        Return moCtls(miCounter).FontSize.ToString()
 
     End Function
     ''' <summary>
@@ -208,9 +204,7 @@ Public Class CAccessForm
     ''' </summary>
     Public Function Caption() As String
         If SupportCaption() Then
-            Dim s As String = moCtls(miCounter).caption.ToString()
-
-            Return s
+            Return moCtls(miCounter).caption.ToString()
 
         End If
         Return String.Empty
@@ -246,9 +240,7 @@ Public Class CAccessForm
         If SupportPicture()  Then
 
 
-            Dim s As String = moCtls(miCounter).Picture.ToString()
-
-            Return s
+            Return moCtls(miCounter).Picture.ToString()
 
         End If
         Return String.Empty
@@ -273,9 +265,7 @@ Public Class CAccessForm
     Public Function Text() As String
 
         If SupportText() Then
-            Dim s As String = moCtls(miCounter).caption.ToString
-
-            Return s
+            Return moCtls(miCounter).caption.ToString
 
         End If
         Return String.Empty

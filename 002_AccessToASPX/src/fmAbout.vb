@@ -14,13 +14,13 @@ Public Class fmAbout
     Private Sub fmAbout_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.lblVersion.Text = "Version " & Application.ProductVersion
 
-        Dim p_sEULAFilename As String = Application.StartupPath
-        p_sEULAFilename = p_sEULAFilename & "\EULA.HTML"
+        Dim sEULAFilename As String = Application.StartupPath
+        sEULAFilename = sEULAFilename & "\EULA.HTML"
 
         ' Clearing drops the default link so a single link spans the whole text and carries the
         ' EULA path.
         Me.lnkEula.Links.Clear()
-        Me.lnkEula.Links.Add(0, Me.lnkEula.Text.Length, p_sEULAFilename)
+        Me.lnkEula.Links.Add(0, Me.lnkEula.Text.Length, sEULAFilename)
     End Sub
 
     Private Sub lnkEula_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkEula.LinkClicked

@@ -71,18 +71,18 @@ Partial Public Class fmGetReady
     Private Sub fmGetReady_Load(ByVal sender As System.Object, _
     ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim ssTmp As String
+        Dim sOverview As String
 
-        ssTmp = "Database name: " & vbCrLf
-        ssTmp &= "     " & DatabaseName & vbCrLf & vbCrLf
-        ssTmp &= "Form name(s): " & vbCrLf
+        sOverview = "Database name: " & vbCrLf
+        sOverview &= "     " & DatabaseName & vbCrLf & vbCrLf
+        sOverview &= "Form name(s): " & vbCrLf
         Dim Count As Integer
         For Count = 0 To FormsList.Count - 1
-            ssTmp &= "     " & FormsList.Item(Count).ToString & vbCrLf
+            sOverview &= "     " & FormsList.Item(Count).ToString & vbCrLf
         Next
-        ssTmp &= vbCrLf & "Output folder:" & vbCrLf
-        ssTmp &= "     " & FolderName & vbCrLf
-        txtOverview.Text = ssTmp
+        sOverview &= vbCrLf & "Output folder:" & vbCrLf
+        sOverview &= "     " & FolderName & vbCrLf
+        txtOverview.Text = sOverview
 
         lblHdr.Text = "Are you ready to generate ASP.NET Files?"
         lblHdrBold.Text = "Ready?"

@@ -79,7 +79,7 @@ Partial Public Class fmList
         ByVal e As System.EventArgs) Handles btnSelectAll.Click
 
         Dim itemcount As Integer
-        itemcount = CInt(chklForms.Items.Count)
+        itemcount = chklForms.Items.Count
 
         Dim count As Integer
 
@@ -93,7 +93,7 @@ Partial Public Class fmList
     Private Sub btnUnselectAll_Click(ByVal sender As System.Object, _
         ByVal e As System.EventArgs) Handles btnUnselectAll.Click
         Dim itemcount As Integer
-        itemcount = CInt(chklForms.Items.Count)
+        itemcount = chklForms.Items.Count
 
         Dim count As Integer
 

@@ -98,10 +98,9 @@ Public Class fmProgress
             iBottom = iTop + iHeight + 30
         End If
 
-        Dim sbottom, sleft, swidth, sheight As String
-        ' Despite its name, sbottom holds the TOP style value. It fills slot {3}, after Left in
-        ' slot {2}.
-        sbottom = "TOP: " & iTop.ToString & "px"
+        Dim sTopStyle, sleft, swidth, sheight As String
+        ' The TOP style value fills slot {3}, after Left in slot {2}.
+        sTopStyle = "TOP: " & iTop.ToString & "px"
         sleft = " Left: " & iLeft.ToString & "px"
         swidth = " Width=""" & iWidth.ToString & "px"""
         sheight = " Height=""" & iHeight.ToString & "px"""
@@ -170,7 +169,7 @@ Public Class fmProgress
             & "{15}</asp:{0}>"
         Dim sOut As String
         sOut = String.Format(sControl, sType, sName, sleft, _
-            sbottom, swidth, sheight, sBackColor, sFont, sFontSize, _
+            sTopStyle, swidth, sheight, sBackColor, sFont, sFontSize, _
             sBold, sItalic, sForeColor, sText, sExtra, sBorder, sCaption)
         p_oASPX.WriteASP(sOut)
 
@@ -192,7 +191,7 @@ Public Class fmProgress
         Dim sName As String
 
         Dim oAccess As New CAccess(Me.DatabaseName, Me.Password)
-        Dim iForm1 As Integer = 0
+        Dim iControl As Integer = 0
 
         For iForm = 0 To FormsList.Count - 1
 
@@ -224,12 +223,12 @@ Public Class fmProgress
             progress.Step = 1
 
             'Go and add all the controls
-            For iForm1 = 0 To oAccess.Form.Count - 1
+            For iControl = 0 To oAccess.Form.Count - 1
                 ' Moves to the next control before it is read, so the loop runs once for each
                 ' control on the form.
                 oAccess.Form.NextControl()
 
-                'Chode / life for Windows not to freeze.
+                'Give Windows time so it does not freeze.
                 Application.DoEvents()
 
                 'perform the progress
