@@ -46,7 +46,7 @@ Public Class fmDatabase
 #End Region
 
 #Region " Form Events "
-    Private Sub frmDatabase_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fmDatabase_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Load runs once, before the first display, so only values set before the first Show reach
         ' the boxes.
         txtFilename.Text = msFileName

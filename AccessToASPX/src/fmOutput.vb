@@ -50,7 +50,7 @@ Public Class fmOutput
         End Set
     End Property
 
-    Private Sub frmOutput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub fmOutput_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Shows any folder already passed in, so a folder chosen earlier is still there when the
         ' user returns to this step.
         txtFolderName.Text = msFolderName
