@@ -135,9 +135,7 @@ Public Class CAccess
 
         Finally
             If moAccess IsNot Nothing Then
-                moAccess.Quit(Access.AcQuitOption.acQuitSaveAll)
-                If Runtime.InteropServices.Marshal.IsComObject(moAccess) Then Runtime.InteropServices.Marshal.ReleaseComObject(moAccess)
-                moAccess = Nothing
+                Quit()
                 Cursor.Current = Cursors.Default
             End If
         End Try
